@@ -16,9 +16,10 @@ Public Class MainformTests
         Clipboard.SetText(first)
         Assert.True(WaitFor(Function() Count(first) = 1))
         Clipboard.SetText(first)
+        WaitFor(Function() Count(first) > 1, 0.5)
+        Assert.Equal(1, Count(first))
         Clipboard.SetText(second)
         Assert.True(WaitFor(Function() Count(second) = 1))
-        Assert.Equal(1, Count(first))
     End Sub
 
     <Fact>
