@@ -19,8 +19,12 @@ Public Class Mainform
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        RichTextBox1.Text = My.Computer.Clipboard.GetText
-        If RichTextBox1.Text = RichTextBox2.Text Then
+        Try
+            RichTextBox1.Text = My.Computer.Clipboard.GetText
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            Exit Sub
+        End Try
+        If RichTextBox1.Text = RichTextBox2.Text Or RichTextBox1.Text = String.Empty Then
             Exit Sub
         End If
         RichTextBox2.Text = RichTextBox1.Text
@@ -37,14 +41,16 @@ Public Class Mainform
             NotifyIcon1.Visible = True
         End If
         ToolStripTextBox1.Text = MESSAGE
-        RichTextBox1.Text = My.Computer.Clipboard.GetText
+        Try
+            RichTextBox1.Text = My.Computer.Clipboard.GetText
+        Catch ex As System.Runtime.InteropServices.ExternalException
+        End Try
         RichTextBox2.Text = RichTextBox1.Text
-        ListView1.Items.Add(RichTextBox1.Text)
+        If RichTextBox1.Text <> String.Empty Then ListView1.Items.Add(RichTextBox1.Text)
         Timer1.Enabled = True
 
-        If My.Settings.autoup = "0" Then Exit Sub
-        If My.Computer.Network.IsAvailable = True Then
-            WebBrowser2.Navigate("http://updates.example/update/mc.htm")
+        If My.Settings.autoup <> "0" AndAlso My.Computer.Network.IsAvailable = True Then
+            WebBrowser2.Navigate("https://updates.example/update/mc.htm")
         End If
 
         If My.Settings.visible = "1" Then
@@ -62,7 +68,11 @@ Public Class Mainform
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        RichTextBox4.Text = My.Computer.Clipboard.GetText
+        Try
+            RichTextBox4.Text = My.Computer.Clipboard.GetText
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            Exit Sub
+        End Try
         If RichTextBox3.Text = RichTextBox4.Text Then
             Exit Sub
         End If
@@ -83,8 +93,12 @@ Public Class Mainform
             Exit Sub
         End If
         TextBox2.Text = ListView1.SelectedItems(0).Text
-        My.Computer.Clipboard.SetText(ListView1.SelectedItems(0).Text)
-        RichTextBox3.Text = My.Computer.Clipboard.GetText
+        Try
+            My.Computer.Clipboard.SetText(ListView1.SelectedItems(0).Text)
+            RichTextBox3.Text = My.Computer.Clipboard.GetText
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+        End Try
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
@@ -118,8 +132,12 @@ Public Class Mainform
             Exit Sub
         End If
         TextBox2.Text = ListView1.SelectedItems(0).Text
-        My.Computer.Clipboard.SetText(ListView1.SelectedItems(0).Text)
-        RichTextBox3.Text = My.Computer.Clipboard.GetText
+        Try
+            My.Computer.Clipboard.SetText(ListView1.SelectedItems(0).Text)
+            RichTextBox3.Text = My.Computer.Clipboard.GetText
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+        End Try
     End Sub
 
 
@@ -181,7 +199,7 @@ Public Class Mainform
         Else
             Label1.Visible = False
             If MessageBox.Show("New update is available, Update now ?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                Process.Start("http://updates.example/downloads/programs/MELVANIA-Multi-Clipboard-setup.exe")
+                Process.Start("https://updates.example/downloads/programs/MELVANIA-Multi-Clipboard-setup.exe")
             End If
         End If
 
@@ -207,7 +225,7 @@ Public Class Mainform
         Else
             Label1.Visible = False
             If MessageBox.Show("New update is available, Update now ?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                Process.Start("http://updates.example/downloads/programs/MELVANIA-Multi-Clipboard-setup.exe")
+                Process.Start("https://updates.example/downloads/programs/MELVANIA-Multi-Clipboard-setup.exe")
             End If
         End If
     End Sub

@@ -16,7 +16,7 @@ Public Class Settingsform
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Mainform.Label1.Visible = True
-        Mainform.WebBrowser1.Navigate("http://updates.example/update/mc.htm")
+        Mainform.WebBrowser1.Navigate("https://updates.example/update/mc.htm")
     End Sub
 
 End Class

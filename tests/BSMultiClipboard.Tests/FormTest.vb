@@ -1,5 +1,5 @@
-' Opens Mainform as the program does (its default instance) with the tray icon on and the update
-' check at start off, and puts the user's settings back as they were when the test is done.
+' Opens Mainform as the program does (its default instance) with the tray icon on, the update
+' check at start off and the window shown, and puts the user's settings back as they were when the test is done.
 Public MustInherit Class FormTest
     Implements IDisposable
 
@@ -10,6 +10,7 @@ Public MustInherit Class FormTest
         My.Settings.newitem = "0"
         My.Settings.icon = "1"
         My.Settings.autoup = "0"
+        My.Settings.visible = "0"
         main = My.MyProject.Forms.Mainform
         main.Show()
     End Sub
@@ -19,6 +20,8 @@ Public MustInherit Class FormTest
             f.Dispose()
         Next
         main.Dispose()
+        ' Mono's NotifyIcon doesn't join the form's components, so the form leaves it (and a balloon) behind.
+        main.NotifyIcon1.Dispose()
         My.Settings.newitem = saved(0)
         My.Settings.icon = saved(1)
         My.Settings.autoup = saved(2)

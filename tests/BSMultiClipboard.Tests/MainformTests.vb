@@ -78,6 +78,12 @@ Public Class MainformTests
     End Sub
 
     <Fact>
+    Public Sub WindowSettingHoldsWithTheUpdateCheckOff()
+        Assert.Equal(FormWindowState.Normal, main.WindowState)
+        Assert.Equal("1", My.Settings.visible)
+    End Sub
+
+    <Fact>
     Public Sub MinimizeHidesToTheTrayAndADoubleClickThereBringsItBack()
         main.WindowState = FormWindowState.Minimized
         Assert.True(WaitFor(Function() Not main.Visible))
