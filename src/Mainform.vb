@@ -34,7 +34,7 @@ Public Class Mainform
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Mainform_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         If My.Settings.icon = "0" Then
             NotifyIcon1.Visible = False
         ElseIf My.Settings.icon = "1" Then
@@ -153,7 +153,7 @@ Public Class Mainform
 
     End Sub
 
-    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+    Private Sub Mainform_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         If My.Settings.icon = "0" Then Exit Sub
         If Me.WindowState = FormWindowState.Minimized Then
             Me.ShowInTaskbar = False
@@ -175,7 +175,7 @@ Public Class Mainform
         Me.TopMost = False
     End Sub
 
-    Private Sub Form1_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub Mainform_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         If My.Settings.icon = "0" Then Exit Sub
         If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Maximized Then
             show_form.Enabled = False
