@@ -103,7 +103,6 @@ Public Class Mainform
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         If MessageBox.Show("Are you sure ?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-            Dim no As String = ListView1.Items.Count
             For Each item In ListView1.SelectedItems
                 item.Remove()
             Next
