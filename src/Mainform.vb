@@ -125,18 +125,7 @@ Public Class Mainform
     End Sub
 
     Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
-        Timer1.Enabled = False
-        Timer2.Enabled = True
-        If ListView1.SelectedItems.Count = 0 Then
-            Exit Sub
-        End If
-        TextBox2.Text = ListView1.SelectedItems(0).Text
-        Try
-            My.Computer.Clipboard.SetText(ListView1.SelectedItems(0).Text)
-            RichTextBox3.Text = My.Computer.Clipboard.GetText
-        Catch ex As System.Runtime.InteropServices.ExternalException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
-        End Try
+        ToolStripButton2_Click(Nothing, Nothing)
     End Sub
 
 
